@@ -104,7 +104,7 @@ Public Class KCSE
             HeinrichLifeComboBox.Text = "Max/Infinite"
         End If
 
-        reader.Position = 2441
+        reader.Position = 2313
         HeinrichFuryComboBox.Text = reader.ReadInt32
         If HeinrichFuryComboBox.Text = "16777215" Then
             HeinrichFuryComboBox.Text = "Max/Infinite"
@@ -533,6 +533,7 @@ Public Class KCSE
             write.Position = 5291
             write.WriteInt32(1)
             write.Position = 5323
+            write.WriteInt32(1)
         End If
 
         ' 14 consecutive Int32 slots from 33549 to 33601 (33549 + 13*4), then two more at 33633
@@ -605,7 +606,7 @@ Public Class KCSE
             write.WriteInt32(16777215)
         End If
         If HeinrichFuryComboBox.Text = "Max/Infinite" Then
-            write.Position = 2441
+            write.Position = 2313
             write.WriteInt32(16777215)
             write.Position = 2317
             write.WriteInt32(16777215)
