@@ -8,45 +8,48 @@ Public Enum Endian
     Little
 End Enum
 
-Public Class Reader
-    Private ReadOnly Input As BinaryReader
+''' <summary>
+''' An open file whose Position is the byte offset of the next read or write.
+''' </summary>
+Public MustInherit Class OffsetFile
+    Protected ReadOnly Data As FileStream
 
-    Public Sub New(path As String, endian As Endian)
-        Input = New BinaryReader(New FileStream(path, FileMode.Open, FileAccess.Read, FileShare.ReadWrite))
+    Protected Sub New(path As String, access As FileAccess)
+        Data = New FileStream(path, FileMode.Open, access, FileShare.ReadWrite)
     End Sub
 
     Public Property Position As Long
         Get
-            Return Input.BaseStream.Position
+            Return Data.Position
         End Get
         Set(value As Long)
-            Input.BaseStream.Position = value
+            Data.Position = value
         End Set
     End Property
+End Class
+
+Public Class Reader
+    Inherits OffsetFile
+
+    Public Sub New(path As String, endian As Endian)
+        MyBase.New(path, FileAccess.Read)
+    End Sub
 
     Public Function ReadInt32() As Integer
-        Return Input.ReadInt32()
+        Return New BinaryReader(Data).ReadInt32()
     End Function
 End Class
 
 Public Class Writer
-    Private ReadOnly Output As BinaryWriter
+    Inherits OffsetFile
 
     Public Sub New(path As String, endian As Endian)
-        Output = New BinaryWriter(New FileStream(path, FileMode.Open, FileAccess.Write, FileShare.ReadWrite))
+        MyBase.New(path, FileAccess.Write)
     End Sub
 
-    Public Property Position As Long
-        Get
-            Return Output.BaseStream.Position
-        End Get
-        Set(value As Long)
-            Output.BaseStream.Position = value
-        End Set
-    End Property
-
     Public Sub WriteInt32(value As Integer)
-        Output.Write(value)
-        Output.Flush()
+        Dim output As New BinaryWriter(Data)
+        output.Write(value)
+        output.Flush()
     End Sub
 End Class
