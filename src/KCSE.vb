@@ -123,6 +123,7 @@ Public Class KCSE
             ' the check at the Gretchen fury write.
             GretchenFuryComboBox.Text = "Max/Not Infinite"
         End If
+        reader.Close()
     End Sub
 
     ''' <summary>
@@ -628,5 +629,6 @@ Public Class KCSE
             write.Position = 2445
             write.WriteInt32(16777215)
         End If
+        write.Close()
     End Sub
 End Class

@@ -59,6 +59,7 @@ Public Class KCSETests
         Assert.Equal("777", Box("HeinrichFuryComboBox").Text)
         Assert.Equal("5", Box("GretchenLifeComboBox").Text)
         Assert.Equal("Max/Not Infinite", Box("GretchenFuryComboBox").Text)
+        File.Open(SavePath, FileMode.Open, FileAccess.ReadWrite, FileShare.None).Close()
 
         For Each difficulty In {(0, "Page"), (1, "Squire"), (2, "Knight"), (4, "Witchslayer"), (5, "5")}
             WriteSave((2048, difficulty.Item1), (2056, 1999999999), (2313, 16777215))
@@ -81,6 +82,7 @@ Public Class KCSETests
         Box("HeinrichFuryComboBox").Text = "Max/Infinite"
         Box("GretchenLifeComboBox").Text = "Max/Infinite"
         Editor.WriteFile(SavePath)
+        File.Open(SavePath, FileMode.Open, FileAccess.ReadWrite, FileShare.None).Close()
 
         Assert.Equal(2000000000, Slot(2056))
         Assert.Equal(4, Slot(2048))

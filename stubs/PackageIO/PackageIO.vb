@@ -1,7 +1,7 @@
 ' Stand-in for the PackageIO library, which no registry here serves: only the members that the
 ' editor calls. Reader and Writer read and write little-endian Int32 values at a byte offset of a
-' file that must already exist. Each keeps its file open, shared with the other, and a write
-' reaches the file at once.
+' file that must already exist. Each keeps its file open, shared with the other, until Close, and
+' a write reaches the file at once.
 Imports System.IO
 
 Public Enum Endian
@@ -26,6 +26,10 @@ Public MustInherit Class OffsetFile
             Data.Position = value
         End Set
     End Property
+
+    Public Sub Close()
+        Data.Close()
+    End Sub
 End Class
 
 Public Class Reader
