@@ -1,7 +1,4 @@
-Imports System.IO
-Imports System.Math
 Imports PackageIO
-Imports Knights_Contract_Save_Editor_v3.KCSE
 
 
 ''' <summary>
